@@ -57,7 +57,7 @@ Public Class ControlDeLineArray
         'INCLINACION
         jInclinacion.Value = lineArray.inclinacionBumper
         'ROTACION
-        jRotacion.Value = lineArray.rotacionBumper
+        jRotacion.Value = -lineArray.rotacionBumper
 
 
         'labels 

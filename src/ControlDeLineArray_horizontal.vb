@@ -51,7 +51,7 @@ Public Class ControlDeLineArray_horizontal
         jY.Value = lineArray.ubicacion.y / Config.unidad_de_medida
         jZ.Value = lineArray.ubicacion.z / Config.unidad_de_medida
         jInclinacion.Value = lineArray.inclinacionBumper
-        jRotacion.Value = lineArray.rotacionBumper
+        jRotacion.Value = -lineArray.rotacionBumper
 
         If lineArray.numeroDeCajas < lineArray.numeroMaximoDeCajas Then
             For i As Integer = lineArray.numeroDeCajas + 1 To lineArray.numeroMaximoDeCajas

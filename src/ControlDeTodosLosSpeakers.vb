@@ -30,8 +30,8 @@ Public Class ControlDeTodosLosSpeakers
 
     Public Sub adaptarseAProject(ByVal project_ As Projecto)
         ' Reuses the rows made by inicializar; no rows are added or removed here.
-        For a = 1 To project.numeroDeSpeakers
-            c_speaker(a).recibe_speaker(project.speaker(a))
+        For a = 1 To project_.numeroDeSpeakers
+            c_speaker(a).recibe_speaker(project_.speaker(a))
             c_speaker(a).actualizar()
         Next
     End Sub
