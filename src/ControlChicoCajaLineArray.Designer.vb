@@ -2,9 +2,6 @@
 Partial Class ControlChicoCajaLineArray
     Inherits System.Windows.Forms.UserControl
 
-    'Requerido por el Diseñador de Windows Forms
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.jNumero = New System.Windows.Forms.Label()
@@ -15,7 +12,7 @@ Partial Class ControlChicoCajaLineArray
         '
         Me.jNumero.Location = New System.Drawing.Point(0, 4)
         Me.jNumero.Name = "jNumero"
-        Me.jNumero.Size = New System.Drawing.Size(30, 13)
+        Me.jNumero.Size = New System.Drawing.Size(30, 20)
         '
         'jAngulo
         '

@@ -2,9 +2,6 @@
 Partial Class Control_Speaker
     Inherits System.Windows.Forms.UserControl
 
-    'Requerido por el Diseñador de Windows Forms
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.jOn = New System.Windows.Forms.CheckBox()

@@ -2,9 +2,6 @@
 Partial Class VentanaPrincipal
     Inherits System.Windows.Forms.Form
 
-    'Requerido por el Diseñador de Windows Forms
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.jMenu = New System.Windows.Forms.MenuStrip()

@@ -2,9 +2,6 @@
 Partial Class controlParaCambiarNombreLineArray
     Inherits System.Windows.Forms.Form
 
-    'Requerido por el Diseñador de Windows Forms
-    Private components As System.ComponentModel.IContainer
-
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
