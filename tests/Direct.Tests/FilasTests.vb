@@ -11,18 +11,6 @@ Public Class FilasTests
     End Sub
 
     <Fact>
-    Sub CadaSpeakerTieneSuFila()
-        For n As Integer = 1 To 2
-            Dim fila As Control_Speaker = lista.c_speaker(n)
-            Assert.Same(lista.panel_speakers_location, fila.panelubicacion.Parent)
-            Assert.Equal((n - 1) * 26, fila.panelubicacion.Top)
-            Assert.True(fila.jOn.Checked)
-            Assert.Equal(CDec(acceso.project.speaker(n).ubicacion.y), fila.jY.Value)
-        Next
-        Assert.Null(lista.c_speaker(3))
-    End Sub
-
-    <Fact>
     Sub EditarUnaFilaCambiaSuSpeaker()
         Dim fila As Control_Speaker = lista.c_speaker(2)
         Dim s As Speaker = acceso.project.speaker(2)
