@@ -63,10 +63,7 @@ Public Class Line_array
             Next
             destino.verticeSuperiorDeVolado = colocar(origen.verticeSuperiorDeVolado, inclinacion, desplazamiento)
             destino.verticeInferiorDeVolado = colocar(origen.verticeInferiorDeVolado, inclinacion, desplazamiento)
-            colgadero = rotar_en_y(origen.verticeInferiorDeVolado, inclinacion)
-            colgadero.x = colgadero.x + desplazamiento.x
-            colgadero.y = colgadero.y + desplazamiento.y
-            colgadero.z = colgadero.z + desplazamiento.z
+            colgadero = inclinarYMover(origen.verticeInferiorDeVolado, inclinacion, desplazamiento)
         Next
     End Sub
 
@@ -75,13 +72,20 @@ Public Class Line_array
     ''' the vertical through ubicacion.
     ''' </summary>
     Private Function colocar(p As punto3d, inclinacion As Double, desplazamiento As punto3d) As punto3d
-        Dim q As punto3d = rotar_en_y(p, inclinacion)
-        q.x = q.x + desplazamiento.x - ubicacion.x
-        q.y = q.y + desplazamiento.y - ubicacion.y
-        q.z = q.z + desplazamiento.z
+        Dim q As punto3d = inclinarYMover(p, inclinacion, desplazamiento)
+        q.x = q.x - ubicacion.x
+        q.y = q.y - ubicacion.y
         q = Calculador.rotar_en_z(q, rotacionBumper)
         q.x = q.x + ubicacion.x
         q.y = q.y + ubicacion.y
+        Return q
+    End Function
+
+    Private Shared Function inclinarYMover(p As punto3d, inclinacion As Double, desplazamiento As punto3d) As punto3d
+        Dim q As punto3d = rotar_en_y(p, inclinacion)
+        q.x = q.x + desplazamiento.x
+        q.y = q.y + desplazamiento.y
+        q.z = q.z + desplazamiento.z
         Return q
     End Function
 

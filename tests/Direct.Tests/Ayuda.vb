@@ -37,6 +37,19 @@ Module Ayuda
     End Function
 
     ''' <summary>
+    ''' Closes every window a test left open.
+    ''' </summary>
+    Sub cerrarVentanas()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Close()
+        Next
+    End Sub
+
+    Function indiceDeAngulo(combo As ComboBox, angulo As Double) As Integer
+        Return combo.Items.Cast(Of Object).ToList().FindIndex(Function(a) CDbl(a) = angulo)
+    End Function
+
+    ''' <summary>
     ''' Lets timers and painting run for up to milisegundos, or until hecho says so.
     ''' </summary>
     Sub esperar(milisegundos As Integer, Optional hecho As Func(Of Boolean) = Nothing)

@@ -5,15 +5,9 @@ Public Class EditoresTests
     Private ReadOnly editor As ControlDeLineArray = ventana.jLineArray
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
-        Next
+        cerrarVentanas()
         Config.unidad_de_medida = 1
     End Sub
-
-    Private Shared Function indiceDeAngulo(combo As ComboBox, angulo As Double) As Integer
-        Return combo.Items.Cast(Of Object).ToList().FindIndex(Function(a) CDbl(a) = angulo)
-    End Function
 
     <Fact>
     Sub XYZEnUnidadesDePantallaVanAUbicacion()

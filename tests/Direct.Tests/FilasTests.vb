@@ -5,9 +5,7 @@ Public Class FilasTests
     Private ReadOnly lista As ControlDeTodosLosSpeakers = ventana.jTodosLosSpeakers
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
-        Next
+        cerrarVentanas()
     End Sub
 
     <Fact>
@@ -53,7 +51,7 @@ Public Class FilasTests
         Dim tercera As punto3d = l.caja(3).forma.verticeInferiorDeVolado
         Dim fila As ControlChicoCajaLineArray = antigua.controlChico(2)
         Assert.Same(l.caja(2), fila.caja)
-        fila.jAngulo.SelectedIndex = fila.jAngulo.Items.Cast(Of Object).ToList().FindIndex(Function(a) CDbl(a) = -3)
+        fila.jAngulo.SelectedIndex = indiceDeAngulo(fila.jAngulo, -3)
         Assert.Equal(-3, l.caja(2).forma.inclinacionDeCajaLineArray)
         Assert.Equal(primera, l.caja(1).forma.verticeInferiorDeVolado)
         Assert.NotEqual(tercera.x, l.caja(3).forma.verticeInferiorDeVolado.x)
