@@ -137,6 +137,8 @@ Partial Class Control_Speaker
         '
         'Control_Speaker
         '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.panelubicacion)
         Me.Name = "Control_Speaker"
         Me.Size = New System.Drawing.Size(1000, 26)

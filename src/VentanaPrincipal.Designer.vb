@@ -20,7 +20,7 @@ Partial Class VentanaPrincipal
         Me.jMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.jVista2d, Me.jVentanaLineArray})
         Me.jMenu.Location = New System.Drawing.Point(0, 0)
         Me.jMenu.Name = "jMenu"
-        Me.jMenu.Size = New System.Drawing.Size(1290, 24)
+        Me.jMenu.Size = New System.Drawing.Size(1400, 24)
         '
         'jVista2d
         '
@@ -34,42 +34,38 @@ Partial Class VentanaPrincipal
         '
         'jLineArray
         '
-        Me.jLineArray.Location = New System.Drawing.Point(0, 27)
+        Me.jLineArray.Dock = System.Windows.Forms.DockStyle.Left
         Me.jLineArray.Name = "jLineArray"
-        Me.jLineArray.Size = New System.Drawing.Size(269, 679)
         '
         'jLineArrayHorizontal
         '
-        Me.jLineArrayHorizontal.Location = New System.Drawing.Point(275, 27)
+        Me.jLineArrayHorizontal.Dock = System.Windows.Forms.DockStyle.Top
         Me.jLineArrayHorizontal.Name = "jLineArrayHorizontal"
-        Me.jLineArrayHorizontal.Size = New System.Drawing.Size(882, 159)
         '
         'jSideView
         '
-        Me.jSideView.Location = New System.Drawing.Point(275, 192)
+        Me.jSideView.Dock = System.Windows.Forms.DockStyle.Left
         Me.jSideView.Name = "jSideView"
         Me.jSideView.Size = New System.Drawing.Size(400, 514)
         '
         'jVentana3d
         '
-        Me.jVentana3d.Location = New System.Drawing.Point(681, 192)
+        Me.jVentana3d.Dock = System.Windows.Forms.DockStyle.Fill
         Me.jVentana3d.Name = "jVentana3d"
-        Me.jVentana3d.Size = New System.Drawing.Size(600, 514)
         '
         'jTodosLosSpeakers
         '
-        Me.jTodosLosSpeakers.Location = New System.Drawing.Point(0, 712)
+        Me.jTodosLosSpeakers.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.jTodosLosSpeakers.Name = "jTodosLosSpeakers"
-        Me.jTodosLosSpeakers.Size = New System.Drawing.Size(1016, 250)
         '
         'VentanaPrincipal
         '
-        Me.ClientSize = New System.Drawing.Size(1290, 965)
-        Me.Controls.Add(Me.jLineArray)
-        Me.Controls.Add(Me.jLineArrayHorizontal)
-        Me.Controls.Add(Me.jSideView)
+        Me.ClientSize = New System.Drawing.Size(1400, 965)
         Me.Controls.Add(Me.jVentana3d)
+        Me.Controls.Add(Me.jSideView)
+        Me.Controls.Add(Me.jLineArrayHorizontal)
         Me.Controls.Add(Me.jTodosLosSpeakers)
+        Me.Controls.Add(Me.jLineArray)
         Me.Controls.Add(Me.jMenu)
         Me.MainMenuStrip = Me.jMenu
         Me.Name = "VentanaPrincipal"

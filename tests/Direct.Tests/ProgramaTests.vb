@@ -23,4 +23,28 @@ Public Class ProgramaTests
             ventana.Close()
         End Try
     End Sub
+
+    <Fact>
+    Sub LaVentanaPrincipalMuestraLasCajasYLasFilasBajoSusTitulos()
+        Dim ventana As VentanaPrincipal = iniciar("")
+        Try
+            Dim editor As ControlDeLineArray_horizontal = ventana.jLineArrayHorizontal
+            Dim panel As Rectangle = editor.jPanelCajas.RectangleToScreen(editor.jPanelCajas.ClientRectangle)
+            Assert.True(editor.RectangleToScreen(editor.ClientRectangle).Contains(panel))
+            Assert.True(ventana.RectangleToScreen(ventana.ClientRectangle).Contains(panel))
+            Dim lista As ControlDeTodosLosSpeakers = ventana.jTodosLosSpeakers
+            Dim fila As Control_Speaker = lista.c_speaker(1)
+            Dim pares As Control(,) = {{fila.jOn, lista.Label6}, {fila.jInv, lista.Label30}, {fila.jX, lista.Label5},
+                {fila.jY, lista.Label3}, {fila.jZ, lista.Label4}, {fila.jModelo, lista.Label34},
+                {fila.jHorizontal, lista.Label33}, {fila.jInclinacion, lista.Label32}, {fila.jGiro, lista.Label31},
+                {fila.jGanancia, lista.Label36}, {fila.jRetardo, lista.Label35}}
+            For n As Integer = 0 To pares.GetUpperBound(0)
+                Dim campo As Integer = pares(n, 0).PointToScreen(Point.Empty).X
+                Dim titulo As Integer = pares(n, 1).PointToScreen(Point.Empty).X
+                Assert.True(Math.Abs(campo - titulo) <= 30, pares(n, 1).Text & ": " & campo & " / " & titulo)
+            Next
+        Finally
+            ventana.Close()
+        End Try
+    End Sub
 End Class
