@@ -25,7 +25,6 @@ Public Class Line_array
         For i As Integer = 1 To numeroMaximoDeCajas
             caja(i) = New Speaker(modelo)
         Next
-        actualizarPuntos()
     End Sub
 
     Public Function isOn() As Boolean

@@ -8,7 +8,6 @@ Module Ayuda
     ''' Starts the program for a brand as Sub Main does, and shows its main window.
     ''' </summary>
     Function iniciar(marca As String) As VentanaPrincipal
-        Config.marca = ""
         Dim ventana As VentanaPrincipal = Programa.iniciar({marca})
         ventana.Show()
         Application.DoEvents()

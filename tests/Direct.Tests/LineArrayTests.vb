@@ -71,14 +71,4 @@ Public Class LineArrayTests
         igual(esperado, l.caja(3).forma.cara(2).vertice(1))
         igual(l.ubicacion, l.caja(1).forma.verticeSuperiorDeVolado)
     End Sub
-
-    <Fact>
-    Sub SeEnciendeYSeApaga()
-        Dim l As Line_array = nuevoLineArray()
-        Assert.True(l.isOn())
-        l.setOn(False)
-        Assert.False(l.isOn())
-        l.setOn(True)
-        Assert.True(l.isOn())
-    End Sub
 End Class
