@@ -143,7 +143,7 @@ Public Class ControlDeLineArray
         If posicion.x <> 0 Or posicion.y <> 0 Then
             normal.x = posicion.x
             normal.y = posicion.y
-            normal.z = posicion.z
+            normal.z = 0
             normal = Calculador.normalizaVector(normal)
             apunta_a.x = posicion.x + normal.x * distancia
             apunta_a.y = posicion.y + normal.y * distancia

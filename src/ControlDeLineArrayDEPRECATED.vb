@@ -110,7 +110,7 @@ Public Class ControlDeLineArrayDEPRECATED
         If p1.x <> 0 Or p1.y <> 0 Then
             u.x = p1.x
             u.y = p1.y
-            u.z = p1.z
+            u.z = 0
             u = normalizaVector(u)
             p2.x = p1.x + u.x * 7
             p2.y = p1.y + u.y * 7

@@ -120,12 +120,11 @@ Public Class ControlDeLineArray_horizontal
         ' The camera goes 7 units further out along the direction from the origin to the array,
         ' and 3 units above it. For example, p=(3,4,0) normalizes to (0.6,0.8,0), which gives a
         ' camera at (7.2,9.6,3). When x and y are both zero, a fixed offset is used instead of
-        ' normalizing. The z component is part of the normalized vector, so a high array gets a
-        ' smaller horizontal offset.
+        ' normalizing. The z component is left out, so a high array gets the same horizontal offset.
         If p.x <> 0 Or p.y <> 0 Then
             ubicacion_de_camara.x = p.x
             ubicacion_de_camara.y = p.y
-            ubicacion_de_camara.z = p.z
+            ubicacion_de_camara.z = 0
             ubicacion_de_camara = Calculador.normalizaVector(ubicacion_de_camara)
             thetha.x = p.x + ubicacion_de_camara.x * 7
             thetha.y = p.y + ubicacion_de_camara.y * 7

@@ -104,10 +104,10 @@ Public Class EditoresTests
     <Fact>
     Sub LocalizarLlevaLaCamaraAlArreglo()
         Dim l As Line_array = acceso.project.lineArray(1)
-        For Each u As punto3d In {New punto3d With {.x = 3, .y = 4}, New punto3d}
+        For Each u As punto3d In {New punto3d With {.x = 3, .y = 4, .z = 5}, New punto3d}
             l.ubicacion = u
             editor.jLocate.PerformClick()
-            Dim destino As New punto3d With {.x = If(u.x = 0, -7, 7.2), .y = If(u.x = 0, -7, 9.6), .z = 3}
+            Dim destino As New punto3d With {.x = If(u.x = 0, -7, 7.2), .y = If(u.x = 0, -7, 9.6), .z = u.z + 3}
             esperar(5000, Function() CamaraDeVideo.ubicacion.Equals(CamaraDeVideo.ubicacionDestino))
             Assert.Equal(destino.x, CamaraDeVideo.ubicacion.x, 9)
             Assert.Equal(destino.y, CamaraDeVideo.ubicacion.y, 9)
