@@ -30,6 +30,7 @@ Public Class ControlDeTodosLosSpeakers
 
     Public Sub adaptarseAProject(ByVal project_ As Projecto)
         ' Reuses the rows made by inicializar; no rows are added or removed here.
+        project = project_
         For a = 1 To project_.numeroDeSpeakers
             c_speaker(a).recibe_speaker(project_.speaker(a))
             c_speaker(a).actualizar()

@@ -34,6 +34,7 @@ Public Class FilasTests
         Next
         Dim fila As Control_Speaker = lista.c_speaker(2)
         lista.adaptarseAProject(otro)
+        Assert.Same(otro, lista.project)
         Assert.Same(fila, lista.c_speaker(2))
         Assert.Equal("OS80", fila.jModelo.Text)
         Assert.Equal(4D, fila.jZ.Value)
