@@ -110,7 +110,7 @@ Partial Public Class Models
             maximo_abscisa = -100.0
             With speakerModel(i).forma
                 For j = 1 To .numero_de_caras
-                    For e1 = 0 To .cara(j).numero_de_vertices
+                    For e1 = 1 To .cara(j).numero_de_vertices
                         If .cara(j).vertice(e1).x > maximo_abscisa Then
                             maximo_abscisa = .cara(j).vertice(e1).x
                         End If
