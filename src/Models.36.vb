@@ -645,7 +645,7 @@ Partial Public Class Models
                 .cara(33).vertice(4).y = 1.68962465735761
                 .cara(33).vertice(4).z = 1.46657063369633
                 ' This runs once, after all faces are filled. Running it again would undo the
-                ' mirror and shift y down by another 1.52. It reads numero_de_vertices for each
+                ' mirror and shift y down by another 1.524. It reads numero_de_vertices for each
                 ' face, so those counts must match the vertices written above.
                 For lado_arma As Integer = 1 To .numero_de_caras
                     For vertice As Integer = 1 To .cara(lado_arma).numero_de_vertices
@@ -653,10 +653,9 @@ Partial Public Class Models
                         ' still at x = 0 and the recess floor at -0.5603875. Mirroring one axis
                         ' also reverses the winding of every face's vertex order.
                         .cara(lado_arma).vertice(vertice).x = -.cara(lado_arma).vertice(vertice).x
-                        ' The shift is 1.52, not 1.524. The box ends up between y = -1.52 and
-                        ' 1.528, and the line where the two arcs meet sits at y = 0.004 rather
-                        ' than 0.
-                        .cara(lado_arma).vertice(vertice).y = .cara(lado_arma).vertice(vertice).y - 1.52
+                        ' The shift is 1.524, half the height. The box ends up between y = -1.524
+                        ' and 1.524, and the line where the two arcs meet sits at y = 0.
+                        .cara(lado_arma).vertice(vertice).y = .cara(lado_arma).vertice(vertice).y - 1.524
                     Next
                 Next
             End With
