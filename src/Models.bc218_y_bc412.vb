@@ -24,11 +24,11 @@ Partial Public Class  Models
 
         speakerModel(n).setPowerRating(3400)
 
-        Dim rraux As New StringReader(My.Resources.bc218)
+        Dim lector As New StringReader(My.Resources.bc218)
         ' This model's resource is read with the VERSION2 loader, while bc412 uses the other one.
         ' The resource text must match the format of the loader chosen.
-        Call lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(rraux, n)
-        rraux.Close()
+        Call lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, n)
+        lector.Close()
 
 
         ' Lowers the band at the ISO 250 Hz position by a further 20. This must come after the
@@ -464,10 +464,10 @@ Partial Public Class  Models
 
         speakerModel(n).setPowerRating(4000)
 
-        Dim rraux As New StringReader(My.Resources.bc412)
+        Dim lector As New StringReader(My.Resources.bc412)
         ' Uses the non-VERSION2 loader; the bc412 resource must be in that loader's format.
-        Call lee_txt_y_cargalo_a_modelo_caja_numero(rraux, n)
-        rraux.Close()
+        Call lee_txt_y_cargalo_a_modelo_caja_numero(lector, n)
+        lector.Close()
 
 
         Dim m As Model = speakerModel(n)

@@ -19,7 +19,7 @@ Partial Public Class Models
 
         ' The text resource is parsed into the slot just created, so the counter has to be
         ' incremented first. The reader is closed on the same line right after the call.
-        Dim myStringReade32 As New System.IO.StringReader(My.Resources.J6b) : lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(myStringReade32, numero_de_modelos_speaker) : myStringReade32.Close()
+        Dim lector As New System.IO.StringReader(My.Resources.J6b) : lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker) : lector.Close()
         ' The 500 is scaled by Constantes.factorLibrasKg before being stored as kilograms.
         speakerModel(numero_de_modelos_speaker).setPesoKg(Constantes.factorLibrasKg * 500)
         speakerModel(numero_de_modelos_speaker).setPowerRating(0)
@@ -177,7 +177,7 @@ Partial Public Class Models
 
         ' The resource is parsed into the slot just created. The reader is closed straight after
         ' the call.
-        Dim myStringReade32 As New System.IO.StringReader(My.Resources.sm80f) : lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(myStringReade32, numero_de_modelos_speaker) : myStringReade32.Close()
+        Dim lector As New System.IO.StringReader(My.Resources.sm80f) : lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker) : lector.Close()
         With speakerModel(numero_de_modelos_speaker)
             With .forma
                 ' 2 end caps of 15 vertices plus 15 side quads, one per outline edge. This must

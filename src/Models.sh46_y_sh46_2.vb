@@ -24,9 +24,9 @@ Partial Public Class Models
 
         ' The embedded text is read fully into slot i before the reader is closed. The data must
         ' be loaded before anything below uses speakerModel(i).
-        Dim asd1 As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh46)
-        lee_txt_y_cargalo_a_modelo_caja_numero(asd1, i)
-        asd1.Close()
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh46)
+        lee_txt_y_cargalo_a_modelo_caja_numero(lector, i)
+        lector.Close()
 
         Dim mod_ As Model = speakerModel(i)
         ' forma is fetched after loading, so the outline below is written into whatever Wireframe
@@ -159,9 +159,9 @@ Partial Public Class Models
         speakerModel(i).setTipoCluster(Model.CLUSTER_2)
         speakerModel(i).nombreModeloBaseDeCluster = "SH46"
 
-        Dim asd17 As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh46_2)
-        lee_txt_y_cargalo_a_modelo_caja_numero(asd17, i)
-        asd17.Close()
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh46_2)
+        lee_txt_y_cargalo_a_modelo_caja_numero(lector, i)
+        lector.Close()
 
         Dim mod_ As Model = speakerModel(i)
         Dim form As Wireframe = speakerModel(i).forma

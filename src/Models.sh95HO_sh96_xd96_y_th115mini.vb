@@ -23,9 +23,9 @@ Partial Public Class Models
 
         ' Acoustic data comes from the embedded text resource, read through a StringReader that is
         ' closed once the loader returns.
-        Dim cadena_xxx As New IO.StringReader(My.Resources.sh95ho)
-        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(cadena_xxx, numero_de_modelos_speaker)
-        cadena_xxx.Close()
+        Dim lector As New IO.StringReader(My.Resources.sh95ho)
+        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker)
+        lector.Close()
 
         With speakerModel(numero_de_modelos_speaker)
             With .forma
@@ -154,12 +154,12 @@ Partial Public Class Models
         speakerModel(numero_de_modelos_speaker).setPesoKg(Constantes.factorLibrasKg * 215)
         speakerModel(numero_de_modelos_speaker).setPowerRating(1400)
 
-        Dim cadena_xxx As New IO.StringReader(My.Resources.sh96)
+        Dim lector As New IO.StringReader(My.Resources.sh96)
         ' This model reads its resource with the other loader, unlike the three beside it. The
         ' text in My.Resources.sh96 has to be in the format this routine reads, so changing one
         ' means changing the other.
-        lee_txt_y_cargalo_a_modelo_caja_numero(cadena_xxx, numero_de_modelos_speaker)
-        cadena_xxx.Close()
+        lee_txt_y_cargalo_a_modelo_caja_numero(lector, numero_de_modelos_speaker)
+        lector.Close()
 
         With speakerModel(numero_de_modelos_speaker)
             With .forma
@@ -334,9 +334,9 @@ Partial Public Class Models
         speakerModel(numero_de_modelos_speaker).setPowerRating(1400)
 
 
-        Dim cadena_xxx As New IO.StringReader(My.Resources.xd96)
-        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(cadena_xxx, numero_de_modelos_speaker)
-        cadena_xxx.Close()
+        Dim lector As New IO.StringReader(My.Resources.xd96)
+        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker)
+        lector.Close()
 
         With speakerModel(numero_de_modelos_speaker)
             With .forma
@@ -506,9 +506,9 @@ Partial Public Class Models
         speakerModel(numero_de_modelos_speaker).setPowerRating(1000)
 
 
-        Dim cadena_xxx As New IO.StringReader(My.Resources.THmini115)
-        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(cadena_xxx, numero_de_modelos_speaker)
-        cadena_xxx.Close()
+        Dim lector As New IO.StringReader(My.Resources.THmini115)
+        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker)
+        lector.Close()
         ' Set once the acoustic data is loaded; none of the other three models here calls it.
         speakerModel(numero_de_modelos_speaker).setTipoRadiador(1)
 

@@ -24,12 +24,12 @@ Partial Public Class Models
         speakerModel(l).setPowerRating(0)
 
         ' Response text comes from resource sh96, whose name differs from the model name.
-        Dim myString As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh96)
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh96)
         ' The reader is given only the index l, not the model, so speakerModel(l) has to exist
         ' before this call.
-        lee_txt_y_cargalo_a_modelo_caja_numero(myString, l)
-        ' Closed here, so the reader may not hold on to myString after it returns.
-        myString.Close()
+        lee_txt_y_cargalo_a_modelo_caja_numero(lector, l)
+        ' Closed here, so the reader may not hold on to lector after it returns.
+        lector.Close()
 
         With speakerModel(l)
             With .forma
@@ -197,11 +197,11 @@ Partial Public Class Models
         speakerModel(l).setPesoKg(Constantes.factorLibrasKg * 120)
         speakerModel(l).setPowerRating(0)
 
-        Dim myString As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh9040)
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.sh9040)
         ' This resource is parsed by the VERSION2_SPL reader, not the reader the other three
         ' models use, so its text must follow that reader's layout.
-        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(myString, l)
-        myString.Close()
+        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, l)
+        lector.Close()
 
         With speakerModel(l)
             With .forma
@@ -461,9 +461,9 @@ Partial Public Class Models
         speakerModel(l).setPesoKg(Constantes.factorLibrasKg * 69)
         speakerModel(l).setPowerRating(400)
 
-        Dim myString As System.IO.StringReader = New System.IO.StringReader(My.Resources.shdfa)
-        Models.lee_txt_y_cargalo_a_modelo_caja_numero(myString, l)
-        myString.Close()
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.shdfa)
+        Models.lee_txt_y_cargalo_a_modelo_caja_numero(lector, l)
+        lector.Close()
 
         With speakerModel(l)
             With .forma
@@ -596,9 +596,9 @@ Partial Public Class Models
         speakerModel(l).numeroDeListaEnDirect = l
         speakerModel(l).setMaxSpl(125)
 
-        Dim myString As System.IO.StringReader = New System.IO.StringReader(My.Resources.shmicro)
-        Models.lee_txt_y_cargalo_a_modelo_caja_numero(myString, l)
-        myString.Close()
+        Dim lector As System.IO.StringReader = New System.IO.StringReader(My.Resources.shmicro)
+        Models.lee_txt_y_cargalo_a_modelo_caja_numero(lector, l)
+        lector.Close()
 
         With speakerModel(l)
             With .forma

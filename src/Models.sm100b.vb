@@ -18,14 +18,14 @@ Partial Public Class Models
 
         ' The acoustic data comes from the embedded sm100b text. The reader is closed once the
         ' loader has read it, whether or not anything was loaded.
-        Dim STREAM1 As New System.IO.StringReader(My.Resources.sm100b)
+        Dim lector As New System.IO.StringReader(My.Resources.sm100b)
 
 
         'optimizado
-        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(STREAM1, I)
+        lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, I)
         'optimizado
 
-        STREAM1.Close()
+        lector.Close()
 
         With speakerModel(I)
             With .forma
