@@ -133,11 +133,11 @@ Public Class ControlDeLineArray
         If Config.controles_deshabilitados Then Return
         Dim posicion As punto3d
         posicion = lineArray.ubicacion
-        Dim apunta_a As New punto3d
+        Dim ubicacion_de_camara As New punto3d
         Dim normal As New punto3d
         Const distancia As Double = 7
 
-        ' The camera target is pushed 7 units outward along the normalized position vector and 3
+        ' The camera is placed 7 units outward along the position's horizontal direction and 3
         ' units up. For example, (3,4,0) gives (7.2,9.6,3). When x and y are both 0 there is no
         ' outward direction, so a fixed offset of -7,-7 is used instead.
         If posicion.x <> 0 Or posicion.y <> 0 Then
@@ -145,16 +145,16 @@ Public Class ControlDeLineArray
             normal.y = posicion.y
             normal.z = 0
             normal = Calculador.normalizaVector(normal)
-            apunta_a.x = posicion.x + normal.x * distancia
-            apunta_a.y = posicion.y + normal.y * distancia
-            apunta_a.z = posicion.z + 3
+            ubicacion_de_camara.x = posicion.x + normal.x * distancia
+            ubicacion_de_camara.y = posicion.y + normal.y * distancia
+            ubicacion_de_camara.z = posicion.z + 3
         Else
-            apunta_a.x = posicion.x - distancia
-            apunta_a.y = posicion.y - distancia
-            apunta_a.z = posicion.z + 3
+            ubicacion_de_camara.x = posicion.x - distancia
+            ubicacion_de_camara.y = posicion.y - distancia
+            ubicacion_de_camara.z = posicion.z + 3
         End If
 
-        Call CamaraDeVideo.setApunta_y_Ubicacion_a_la_que_hay_que_ir(posicion, apunta_a)
+        Call CamaraDeVideo.setApunta_y_Ubicacion_a_la_que_hay_que_ir(posicion, ubicacion_de_camara)
 
         Manejador.ultimaVentana3dOcupada.IrDondeHayQueIr(20, 1000)
     End Sub

@@ -114,30 +114,28 @@ Public Class ControlDeLineArray_horizontal
 
     Private Sub jLocate_Click(sender As Object, e As EventArgs) Handles jLocate.Click
         Dim p As punto3d = lineArray.ubicacion
-        Dim thetha As punto3d = New punto3d
         Dim ubicacion_de_camara As punto3d = New punto3d
+        Dim normal As punto3d = New punto3d
 
         ' The camera goes 7 units further out along the direction from the origin to the array,
         ' and 3 units above it. For example, p=(3,4,0) normalizes to (0.6,0.8,0), which gives a
         ' camera at (7.2,9.6,3). When x and y are both zero, a fixed offset is used instead of
         ' normalizing. The z component is left out, so a high array gets the same horizontal offset.
         If p.x <> 0 Or p.y <> 0 Then
-            ubicacion_de_camara.x = p.x
-            ubicacion_de_camara.y = p.y
-            ubicacion_de_camara.z = 0
-            ubicacion_de_camara = Calculador.normalizaVector(ubicacion_de_camara)
-            thetha.x = p.x + ubicacion_de_camara.x * 7
-            thetha.y = p.y + ubicacion_de_camara.y * 7
-            thetha.z = p.z + 3
+            normal.x = p.x
+            normal.y = p.y
+            normal.z = 0
+            normal = Calculador.normalizaVector(normal)
+            ubicacion_de_camara.x = p.x + normal.x * 7
+            ubicacion_de_camara.y = p.y + normal.y * 7
+            ubicacion_de_camara.z = p.z + 3
         Else
-            thetha.x = p.x - 7
-            thetha.y = p.y - 7
-            thetha.z = p.z + 3
+            ubicacion_de_camara.x = p.x - 7
+            ubicacion_de_camara.y = p.y - 7
+            ubicacion_de_camara.z = p.z + 3
         End If
 
-        ' The method name suggests p is the point being aimed at and thetha is where the camera
-        ' goes.
-        CamaraDeVideo.setApunta_y_Ubicacion_a_la_que_hay_que_ir(p, thetha)
+        CamaraDeVideo.setApunta_y_Ubicacion_a_la_que_hay_que_ir(p, ubicacion_de_camara)
         Manejador.ultimaVentana3dOcupada.IrDondeHayQueIr(20, 1000)
 
     End Sub
