@@ -26,7 +26,7 @@ Public Class ControlDeLineArray_horizontal
         ' The previous flag value is saved and restored instead of being reset to False. When this
         ' runs from inside a handler such as jNumeroDeCajas_ValueChanged, any outer suppression
         ' stays in force afterwards.
-        Dim el_bool As Boolean = Config.controles_deshabilitados
+        Dim estadoControlesDeshabilitados As Boolean = Config.controles_deshabilitados
 
         ' While the flag is set, the ValueChanged handlers exit early. The values written below
         ' therefore do not flow back into lineArray or trigger a system update.
@@ -66,7 +66,7 @@ Public Class ControlDeLineArray_horizontal
             label(i).Visible = True
         Next
 
-        Config.controles_deshabilitados = el_bool
+        Config.controles_deshabilitados = estadoControlesDeshabilitados
 
     End Sub
 
