@@ -45,9 +45,8 @@ Partial Public Class Models
 
         ' Lowers the band that get_numero_de_frecuencia_iso(200) maps to by 20 from whatever value
         ' the load left there. It is relative, so running this line twice lowers the band by 40.
-        ' CInt rounds the returned value to the nearest whole index, and both sides use the same
-        ' lookup so they hit the same band.
-        speakerModel(numero).reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(200))) = speakerModel(numero).reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(200))) - 20
+        ' Both sides use the same lookup, so they hit the same band.
+        speakerModel(numero).reduccion_frecuencia(get_numero_de_frecuencia_iso(200)) = speakerModel(numero).reduccion_frecuencia(get_numero_de_frecuencia_iso(200)) - 20
 
         ' Everything below builds the cabinet outline in .forma of this model.
         With speakerModel(numero)

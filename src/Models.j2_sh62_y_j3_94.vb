@@ -27,10 +27,10 @@ Partial Public Class Models
             ' Only these four bands are written, and every other band keeps what it held after
             ' loading. CInt turns the band number into an array index. Each value stands alone
             ' rather than adding up: 12.5 kHz at -2.5 is milder than 10 kHz at -4.
-            .reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(8000))) = -2
-            .reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(10000))) = -4
-            .reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(12500))) = -2.5
-            .reduccion_frecuencia(CInt(get_numero_de_frecuencia_iso(16000))) = -4
+            .reduccion_frecuencia(get_numero_de_frecuencia_iso(8000)) = -2
+            .reduccion_frecuencia(get_numero_de_frecuencia_iso(10000)) = -4
+            .reduccion_frecuencia(get_numero_de_frecuencia_iso(12500)) = -2.5
+            .reduccion_frecuencia(get_numero_de_frecuencia_iso(16000)) = -4
             With .forma
                 ' The outline is a six-corner profile in the x-y plane, run along z from -0.765 to
                 ' 0.765. Faces 2 and 6 are its two ends, and faces 1, 3, 4, 5, 7 and 8 are one per
