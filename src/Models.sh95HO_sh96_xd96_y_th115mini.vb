@@ -510,7 +510,7 @@ Partial Public Class Models
         lee_txt_y_cargalo_a_modelo_caja_numeroVERSION2_SPL(lector, numero_de_modelos_speaker)
         lector.Close()
         ' Set once the acoustic data is loaded; none of the other three models here calls it.
-        speakerModel(numero_de_modelos_speaker).setTipoRadiador(1)
+        speakerModel(numero_de_modelos_speaker).setTipoRadiador(Model.TIPO_RADIADOR_SUBBAJO)
 
         With speakerModel(numero_de_modelos_speaker)
             With .forma
