@@ -38,9 +38,9 @@ Partial Public Class Models
             reader.Close()
         '----------------------------------------------------------
         modelo = speakerModel(posicion)
-        Dim ow As Wireframe
-        ow = modelo.forma
-        With ow
+        Dim forma As Wireframe
+        forma = modelo.forma
+        With forma
             ' The point sits on the y = 0, z = 0 axis at x = -0.52. That is 0.13 beyond the plane
             ' x = -0.39 of face 6 and 0.52 from the plane x ≈ 0 of face 10.
             .vertice_radiante.y = 0
@@ -247,11 +247,11 @@ Partial Public Class Models
         reader.Close()
         '----------------------------------------------------------
         modelo = speakerModel(posicion)
-        Dim ow As Wireframe
-        ow = modelo.forma
+        Dim forma As Wireframe
+        forma = modelo.forma
         ' vertice_radiante is not assigned in this block, so it keeps whatever value modelo.forma
         ' already held after the load.
-        With ow
+        With forma
             ' One 16-face shape covers both boxes, and the same count rule as in sm60f applies.
             ' The outline is mirrored in y: faces 10 and 8, 11 and 7, and 14 and 15 are the same
             ' faces with y negated.
