@@ -6,7 +6,7 @@ Public Class ControlChicoCajaLineArray
 
     Private Sub jAngulo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles jAngulo.SelectedIndexChanged
         If Config.controles_deshabilitados Then Return
-        caja.forma.inclinacionDeCajaLineArray = Val(jAngulo.Text)
+        caja.forma.inclinacionDeCajaLineArray = CDbl(jAngulo.SelectedItem)
         Manejador.variacion_en_sistema()
     End Sub
 End Class

@@ -317,11 +317,12 @@ Public Class ControlDeLineArray
     ''' </summary>
     Private Sub ComboBox23_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox23.SelectedIndexChanged, ComboBox22.SelectedIndexChanged, ComboBox21.SelectedIndexChanged, ComboBox20.SelectedIndexChanged, ComboBox19.SelectedIndexChanged, ComboBox18.SelectedIndexChanged, ComboBox17.SelectedIndexChanged, ComboBox16.SelectedIndexChanged, ComboBox15.SelectedIndexChanged, ComboBox14.SelectedIndexChanged, ComboBox13.SelectedIndexChanged, ComboBox12.SelectedIndexChanged, ComboBox11.SelectedIndexChanged, ComboBox10.SelectedIndexChanged, ComboBox9.SelectedIndexChanged, ComboBox8.SelectedIndexChanged, ComboBox7.SelectedIndexChanged, ComboBox6.SelectedIndexChanged, ComboBox5.SelectedIndexChanged, ComboBox4.SelectedIndexChanged, ComboBox3.SelectedIndexChanged, ComboBox2.SelectedIndexChanged, ComboBox40.SelectedIndexChanged, ComboBox39.SelectedIndexChanged, ComboBox38.SelectedIndexChanged, ComboBox37.SelectedIndexChanged, ComboBox36.SelectedIndexChanged, ComboBox35.SelectedIndexChanged, ComboBox34.SelectedIndexChanged, ComboBox33.SelectedIndexChanged, ComboBox32.SelectedIndexChanged, ComboBox31.SelectedIndexChanged, ComboBox30.SelectedIndexChanged, ComboBox29.SelectedIndexChanged, ComboBox28.SelectedIndexChanged, ComboBox27.SelectedIndexChanged, ComboBox26.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox24.SelectedIndexChanged, ComboBox1.SelectedIndexChanged
 
+        If Config.controles_deshabilitados Then Return
         Dim i As Integer
         i = sender.tag
-        ' Val takes the leading number with '.' as decimal separator, so "12.5" gives 12.5 and
-        ' non-numeric text gives 0.
-        lineArray.caja(i).forma.inclinacionDeCajaLineArray = Val(rotacionCaja(i).Text)
+        ' The chosen item is the angle itself, so no text is read back under the culture's
+        ' decimal separator; with no item chosen the angle is 0.
+        lineArray.caja(i).forma.inclinacionDeCajaLineArray = CDbl(rotacionCaja(i).SelectedItem)
         lineArray.actualizarPuntos()
         variacionEnSistema()
     End Sub

@@ -308,10 +308,11 @@ Public Class ControlDeLineArray_horizontal
                                                                                           ComboBox31.SelectedIndexChanged, ComboBox30.SelectedIndexChanged, ComboBox29.SelectedIndexChanged, ComboBox28.SelectedIndexChanged,
                                                                                           ComboBox27.SelectedIndexChanged, ComboBox26.SelectedIndexChanged, ComboBox25.SelectedIndexChanged, ComboBox24.SelectedIndexChanged
 
+        If Config.controles_deshabilitados Then Exit Sub
         ' The sender's Tag holds the box index assigned in the constructor, from 1 to 40.
         Dim j As Integer = sender.tag
-        ' Val reads the leading number in the text and returns 0 when the text has none.
-        lineArray.caja(j).forma.inclinacionDeCajaLineArray = Val(rotacionCaja(j).Text)
+        ' The chosen item is the angle itself, so no text is parsed; with none chosen it is 0.
+        lineArray.caja(j).forma.inclinacionDeCajaLineArray = CDbl(rotacionCaja(j).SelectedItem)
         lineArray.actualizarPuntos()
         variacionEnSistema()
 

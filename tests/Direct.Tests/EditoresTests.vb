@@ -72,6 +72,26 @@ Public Class EditoresTests
     End Sub
 
     <Fact>
+    Sub ElAnguloConComaDecimalConservaSuFraccion()
+        Dim cultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            ventana.jVentanaLineArray.PerformClick()
+            Dim antigua As ControlDeLineArrayDEPRECATED = Application.OpenForms.OfType(Of ControlDeLineArrayDEPRECATED).Single()
+            Dim horizontal As ControlDeLineArray_horizontal = ventana.jLineArrayHorizontal
+            For Each combo As ComboBox In {editor.rotacionCaja(2), horizontal.rotacionCaja(3), antigua.controlChico(4).jAngulo}
+                combo.SelectedIndex = indiceDeAngulo(combo, -7.5)
+            Next
+            editor.jNumeroDeCajas.Value = 9
+            Assert.Equal(-7.5, acceso.project.lineArray(1).caja(2).forma.inclinacionDeCajaLineArray)
+            Assert.Equal(-7.5, acceso.project.lineArray(2).caja(3).forma.inclinacionDeCajaLineArray)
+            Assert.Equal(-7.5, acceso.project.lineArray(1).caja(4).forma.inclinacionDeCajaLineArray)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+    <Fact>
     Sub SeApagaYSeEnciende()
         editor.jEstado.Checked = False
         Assert.False(acceso.project.lineArray(1).isOn())
@@ -81,10 +101,17 @@ Public Class EditoresTests
 
     <Fact>
     Sub SeEligeOtroArregloPorSuNombre()
+        ' Loading the other array's angles into the combos neither writes them back nor redraws.
+        acceso.project.lineArray(2).caja(3).forma.inclinacionDeCajaLineArray = -3
+        acceso.project.lineArray(1).caja(3).forma.inclinacionDeCajaLineArray = -4
+        Dim redibujos As Integer = 0
+        AddHandler ventana.jVentana3d.Invalidated, Sub() redibujos += 1
         editor.jName.SelectedIndex = 1
         Assert.Same(acceso.project.lineArray(2), editor.lineArray)
         Assert.Equal(acceso.project.lineArray(2).nombre, editor.Text)
         Assert.Same(acceso.project.lineArray(2), ventana.jSideView.lineArrayExterno)
+        ventana.jLineArrayHorizontal.jName.SelectedIndex = 0
+        Assert.Equal(0, redibujos)
     End Sub
 
     <Fact>
